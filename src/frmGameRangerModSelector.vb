@@ -86,6 +86,9 @@ Public Class frmGameRangerModSelector
 
         modsBindingSource.DataSource = ModTable
         modsBindingNav.BindingSource = modsBindingSource
+        ' Mono's grid matches DataPropertyName to ModTable's columns only when its DataSource is set again.
+        dgvMods.DataSource = Nothing
+        dgvMods.DataSource = modsBindingSource
         ' This is cleared only after binding, so rows loaded from the file don't each open a file
         ' dialog.
         dgvMods_initializing = False
