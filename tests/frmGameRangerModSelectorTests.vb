@@ -29,8 +29,8 @@ Public Class frmGameRangerModSelectorTests
         File.Delete(ModTxt)
     End Sub
 
-    Private Function Shown(modDataXml As String) As DataGridView
-        File.WriteAllText(ModData, modDataXml)
+    Private Function Shown() As DataGridView
+        File.WriteAllText(ModData, TwoMods)
         form = New BZ2GameRangerModSelector.frmGameRangerModSelector
         form.Show()
         Return form.Controls("dgvMods")
@@ -43,7 +43,7 @@ Public Class frmGameRangerModSelectorTests
     <Fact>
     Public Sub StartShowsTheModsOfModDataAndFindsTheRowNamedInModTxt()
         File.WriteAllLines(ModTxt, {"1", "First mod", FirstPK})
-        Dim grid = Shown(TwoMods)
+        Dim grid = Shown()
         Assert.Equal("  First mod ", grid.Rows(0).Cells("DescriptionDataGridViewTextBoxColumn").Value)
         Assert.Equal("C:\BZ2b\bzone.exe", grid.Rows(1).Cells("PathDataGridViewTextBoxColumn").Value)
         Assert.Equal("second.cfg", grid.Rows(1).Cells("ConfigFileDataGridViewTextBoxColumn").Value)
@@ -53,7 +53,7 @@ Public Class frmGameRangerModSelectorTests
 
     <Fact>
     Public Sub SaveWritesModTxtAndModDataThatReadsBack()
-        Shown(TwoMods)
+        Shown()
         PressToolbar("ToolStripButtonSave")
         Assert.Equal({"2", "First mod", "C:\BZ2\bzone.exe", "-config bzone.cfg -nointro",
                       "Second mod", "C:\BZ2b\bzone.exe", "-config second.cfg"}, File.ReadAllLines(ModTxt))
@@ -66,7 +66,7 @@ Public Class frmGameRangerModSelectorTests
 
     <Fact>
     Public Sub CellsEditedInTheGridAreSaved()
-        Dim grid = Shown(TwoMods)
+        Dim grid = Shown()
         grid.Rows(1).Cells("DescriptionDataGridViewTextBoxColumn").Value = "Renamed"
         grid.Rows(1).Cells("ExtraCommands").Value = "-win"
         PressToolbar("ToolStripButtonSave")
@@ -75,7 +75,7 @@ Public Class frmGameRangerModSelectorTests
 
     <Fact>
     Public Sub DeleteModTakesTheCurrentRowOut()
-        Dim grid = Shown(TwoMods)
+        Dim grid = Shown()
         grid.CurrentCell = grid.Rows(0).Cells(0)
         PressToolbar("BindingNavigatorDeleteItem")
         PressToolbar("ToolStripButtonSave")
@@ -84,7 +84,7 @@ Public Class frmGameRangerModSelectorTests
 
     <Fact>
     Public Sub ClosingUnchangedAsksNothingAndWritesNoModTxt()
-        Shown(TwoMods)
+        Shown()
         form.Close()
         Assert.False(File.Exists(ModTxt))
     End Sub
