@@ -36,9 +36,9 @@ Public Class frmGameRangerModSelectorTests
         Return form.Controls("dgvMods")
     End Function
 
-    Private Sub PressToolbar(name As String)
-        CType(form.Controls("modsBindingNav"), ToolStrip).Items(name).PerformClick()
-    End Sub
+    Private Function ToolbarItem(name As String) As ToolStripItem
+        Return CType(form.Controls("modsBindingNav"), ToolStrip).Items(name)
+    End Function
 
     <Fact>
     Public Sub StartShowsTheModsOfModDataAndFindsTheRowNamedInModTxt()
@@ -48,13 +48,13 @@ Public Class frmGameRangerModSelectorTests
         Assert.Equal("C:\BZ2b\bzone.exe", grid.Rows(1).Cells("PathDataGridViewTextBoxColumn").Value)
         Assert.Equal("second.cfg", grid.Rows(1).Cells("ConfigFileDataGridViewTextBoxColumn").Value)
         Assert.Equal("-nointro", grid.Rows(0).Cells("ExtraCommands").Value)
-        Assert.Equal("of 2", CType(form.Controls("modsBindingNav"), ToolStrip).Items("BindingNavigatorCountItem").Text)
+        Assert.Equal("of 2", ToolbarItem("BindingNavigatorCountItem").Text)
     End Sub
 
     <Fact>
     Public Sub SaveWritesModTxtAndModDataThatReadsBack()
         Shown()
-        PressToolbar("ToolStripButtonSave")
+        ToolbarItem("ToolStripButtonSave").PerformClick()
         Assert.Equal({"2", "First mod", "C:\BZ2\bzone.exe", "-config bzone.cfg -nointro",
                       "Second mod", "C:\BZ2b\bzone.exe", "-config second.cfg"}, File.ReadAllLines(ModTxt))
         Dim saved As New BZ2GameRangerModSelector.ModsTable
@@ -69,7 +69,7 @@ Public Class frmGameRangerModSelectorTests
         Dim grid = Shown()
         grid.Rows(1).Cells("DescriptionDataGridViewTextBoxColumn").Value = "Renamed"
         grid.Rows(1).Cells("ExtraCommands").Value = "-win"
-        PressToolbar("ToolStripButtonSave")
+        ToolbarItem("ToolStripButtonSave").PerformClick()
         Assert.Equal({"Renamed", "C:\BZ2b\bzone.exe", "-config second.cfg -win"}, File.ReadAllLines(ModTxt).Skip(4))
     End Sub
 
@@ -77,8 +77,8 @@ Public Class frmGameRangerModSelectorTests
     Public Sub DeleteModTakesTheCurrentRowOut()
         Dim grid = Shown()
         grid.CurrentCell = grid.Rows(0).Cells(0)
-        PressToolbar("BindingNavigatorDeleteItem")
-        PressToolbar("ToolStripButtonSave")
+        ToolbarItem("BindingNavigatorDeleteItem").PerformClick()
+        ToolbarItem("ToolStripButtonSave").PerformClick()
         Assert.Equal({"1", "Second mod", "C:\BZ2b\bzone.exe", "-config second.cfg"}, File.ReadAllLines(ModTxt))
     End Sub
 
