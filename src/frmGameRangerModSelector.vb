@@ -136,7 +136,7 @@ Public Class frmGameRangerModSelector
             Case 1 'Path column. Select BZ2
                 ofd.Filter = "bzone.exe | bzone.exe"
                 If ofd.ShowDialog = DialogResult.OK Then
-                    dgvMods(e.ColumnIndex, e.RowIndex).OwningRow.Cells(e.ColumnIndex).Value = ofd.FileName
+                    dgvMods(e.ColumnIndex, e.RowIndex).Value = ofd.FileName
                     modsBindingSource.EndEdit()
                     CurrentDirectory = New FileInfo(ofd.FileName).DirectoryName
                 End If
@@ -145,7 +145,7 @@ Public Class frmGameRangerModSelector
                 If ofd.ShowDialog = DialogResult.OK Then
                     Dim tFI As New FileInfo(ofd.FileName)
                     ' Only the file name is kept; SaveData writes it after -config.
-                    dgvMods(e.ColumnIndex, e.RowIndex).OwningRow.Cells(e.ColumnIndex).Value = tFI.Name
+                    dgvMods(e.ColumnIndex, e.RowIndex).Value = tFI.Name
                     modsBindingSource.EndEdit()
                     CurrentDirectory = tFI.DirectoryName
                 End If
