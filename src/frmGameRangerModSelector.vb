@@ -101,11 +101,9 @@ Public Class frmGameRangerModSelector
         End If
         modsBindingSource.EndEdit()
         ModTable.WriteXml(modfileinfo.FullName)
-        Dim modstream As Stream
         ' FileMode.Create truncates any existing Mod.txt.
-        modstream = File.Open(ModTxt.FullName, FileMode.Create)
         ' Characters outside ASCII are written as '?'.
-        Dim mySW As New StreamWriter(modstream, System.Text.Encoding.ASCII)
+        Dim mySW As New StreamWriter(File.Open(ModTxt.FullName, FileMode.Create), System.Text.Encoding.ASCII)
         ' The layout is a count line, then three lines per row. For example, one row with no
         ' config file and extras "-nointro" gives "1", the description, the path, then "-config
         ' bzone.cfg -nointro".
@@ -156,9 +154,8 @@ Public Class frmGameRangerModSelector
         If dgvMods_initializing = True Then Exit Sub
         ' A row added by Add Mod goes straight to the picker, because the read-only Path column
         ' can only be set there.
-        dgvMods(dgvMods.Columns(1).Index, e.RowIndex).Selected = True
-        Dim dgvcea As New System.Windows.Forms.DataGridViewCellEventArgs(1, e.RowIndex)
-        dgvMods_CellDoubleClick(Nothing, dgvcea)
+        dgvMods(1, e.RowIndex).Selected = True
+        dgvMods_CellDoubleClick(Nothing, New DataGridViewCellEventArgs(1, e.RowIndex))
     End Sub
 
     ''' <summary>
